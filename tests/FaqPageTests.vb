@@ -1,7 +1,6 @@
 Imports System.Net
 Imports System.Net.Http
 Imports System.Text.RegularExpressions
-Imports System.Xml.Linq
 Imports Xunit
 
 Public Class FaqPageTests

@@ -1,5 +1,4 @@
 ' Stand-in for the AjaxControlToolkit's Accordion, which can't be had here; written from the FAQ page's markup.
-Imports System.Collections.Generic
 Imports System.Collections.Specialized
 Imports System.Web.UI
 
@@ -30,8 +29,7 @@ Public Class Accordion
     End Sub
 
     Public Function LoadPostData(ByVal postDataKey As String, ByVal postCollection As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
-        Dim index As Integer
-        If Integer.TryParse(postCollection(postDataKey), index) AndAlso index >= 0 AndAlso index < Panes.Count Then SelectedIndex = index
+        Integer.TryParse(postCollection(postDataKey), SelectedIndex)
         Return False
     End Function
 
